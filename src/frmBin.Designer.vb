@@ -225,7 +225,7 @@ Partial Class frmBin
         Me.fraCoef.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.fraCoef.Visible = True
         Me.fraCoef.Name = "fraCoef"
-        Me.lblAns.Text = "The required sample size is   384"
+        Me.lblAns.Text = "The required sample size is   385"
         Me.lblAns.Font = New System.Drawing.Font("Arial", 13.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAns.Size = New System.Drawing.Size(357, 56)
         Me.lblAns.Location = New System.Drawing.Point(256, 352)

@@ -66,22 +66,20 @@ Friend Class frmBin
         Else
             prob = CDbl(txtprob.Text)
             width = CDbl(txtWidth.Text)
-            ' Probabilities of exactly 0 or 1 pass this check and give a size of 0.
-            If prob > 1 Or prob < 0 Then
+            If prob >= 1 Or prob <= 0 Then
                 lblAns.Text = "Error, ensure  0 < probability < 1"
             ElseIf width <= 0 Then
                 lblAns.Text = "Error, ensure  CI width > 0"
             Else
                 ' Total width w = 2*z*sqrt(p(1-p)/n), solved for n. Example: p = 0.5, w = 0.10 at
-                ' 95% gives 4*0.25*1.959964^2/0.01 = 384.15, shown as 384.
+                ' 95% gives 4*0.25*1.959964^2/0.01 = 384.15, rounded up to 385.
                 estimate = 4 * prob * (1 - prob) * (conf ^ 2) / width ^ 2
                 ' CInt overflows above Integer.MaxValue (about 2.147 billion), so oversized
                 ' results are caught here before conversion.
                 If estimate > 2000000000.0# Then
                     GoTo SizeErr
                 Else
-                    ' CInt rounds to the nearest whole number rather than up.
-                    Sample = CInt(4 * prob * (1 - prob) * (conf ^ 2) / width ^ 2)
+                    Sample = CInt(Math.Ceiling(4 * prob * (1 - prob) * (conf ^ 2) / width ^ 2))
                 End If
                 lblAns.Text = "The required sample size is " & CStr(Sample)
             End If

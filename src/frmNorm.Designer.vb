@@ -139,7 +139,7 @@ Partial Class frmNorm
 		Me.lblAns.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lblAns.Size = New System.Drawing.Size(401, 65)
 		Me.lblAns.TabIndex = 11
-		Me.lblAns.Text = "The required sample size is  15"
+		Me.lblAns.Text = "The required sample size is  16"
 		Me.lblaccu.BackColor = System.Drawing.SystemColors.Control
 		Me.lblaccu.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lblaccu.Font = New System.Drawing.Font("Arial", 13.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -82,7 +82,7 @@ Friend Class frmNorm
 		End If
 		
 		' Total width w means a half-width of w/2, so n = (2·z·SD/w)². With the defaults SD 1, w 1
-		' and 95%: 4 × 3.8416 ≈ 15.37, shown as 15.
+		' and 95%: 4 × 3.8416 ≈ 15.37, rounded up to 16.
 		n0 = ((4 * SD ^ 2 * z ^ 2) / (w ^ 2))
 		' Keeps the value below Integer.MaxValue (2,147,483,647) so the CInt below cannot
 		' overflow.
@@ -91,8 +91,7 @@ Friend Class frmNorm
 			Exit Sub
 		End If
 		
-		' CInt rounds to the nearest integer, with ties going to even, not upward.
-		n = CInt((4 * SD ^ 2 * z ^ 2) / (w ^ 2))
+		n = CInt(Math.Ceiling((4 * SD ^ 2 * z ^ 2) / (w ^ 2)))
 		lblAns.Text = "The required sample size is  " & CStr(n)
 		
 	End Sub

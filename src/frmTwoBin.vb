@@ -68,8 +68,7 @@ Friend Class frmTwoBin
         w = CDbl(txtWidth.Text)
         n2 = CDbl(nratio.Text)
 
-        ' The values 0 and 1 themselves pass this check.
-        If (p1 > 1 Or p1 < 0 Or p2 > 1 Or p2 < 0) Then
+        If (p1 >= 1 Or p1 <= 0 Or p2 >= 1 Or p2 <= 0) Then
             lblAns.Text = "Error, ensure 0 < probabilities < 1"
             Exit Sub
         End If
@@ -79,13 +78,16 @@ Friend Class frmTwoBin
             Exit Sub
         End If
 
+        If n2 <= 0 Then
+            lblAns.Text = "Error, n2/n1 ratio must be > 0"
+            Exit Sub
+        End If
+
         ' Total width w means a half-width of w/2, hence the factor 4; n2 holds the n2/n1 ratio
         ' here. With the defaults (p1 = p2 = 0.5, w = 0.10, ratio 1, 95%): 4 × 0.5 × 3.8415 / 0.01
         ' ≈ 768.3, which is rounded up to 769.
         n = 4 * ((p1 * (1 - p1)) + (p2 * (1 - p2) / n2)) * (factor ^ 2) / (w ^ 2)
 
-        ' A ratio of zero with p2 strictly between 0 and 1 makes n infinite, which also lands
-        ' here.
         If n > 2000000000 Then
             lblAns.Text = "Sample size > 2 billion...experiment seems infeasible!"
             Exit Sub

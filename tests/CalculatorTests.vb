@@ -5,26 +5,26 @@ Imports Xunit
 Public Class SingleBinomialTests
 
     <Fact>
-    Public Sub SizeIsRoundedToTheNearestWholeNumber()
+    Public Sub SizeIsRoundedUp()
         Dim form = New frmMain().frmBin
         form.txtprob.Text = "0.2"
         form.txtWidth.Text = "0.05"
         ' 4 * 0.2 * 0.8 * 1.959964^2 / 0.05^2 = 983.41
-        Assert.Equal("The required sample size is 983", form.lblAns.Text)
+        Assert.Equal("The required sample size is 984", form.lblAns.Text)
     End Sub
 
     <Fact>
     Public Sub SwitchingTheConfidenceLevelRecomputesWithTheNewLevel()
         Dim form = New frmMain().frmBin
-        ' p = 0.5, width 0.10: 100 * z^2
+        ' p = 0.5, width 0.10: 100 * z^2, rounded up
         form.opt99.Checked = True
-        Assert.Equal("The required sample size is 663", form.lblAns.Text)
+        Assert.Equal("The required sample size is 664", form.lblAns.Text)
         form.opt90.Checked = True
         Assert.Equal("The required sample size is 271", form.lblAns.Text)
         form.opt80.Checked = True
-        Assert.Equal("The required sample size is 164", form.lblAns.Text)
+        Assert.Equal("The required sample size is 165", form.lblAns.Text)
         form.opt95.Checked = True
-        Assert.Equal("The required sample size is 384", form.lblAns.Text)
+        Assert.Equal("The required sample size is 385", form.lblAns.Text)
     End Sub
 
     <Theory>
@@ -95,11 +95,11 @@ End Class
 Public Class SingleNormalTests
 
     <Fact>
-    Public Sub SdAndWidthGiveTheSizeRoundedToTheNearestWholeNumber()
+    Public Sub SdAndWidthGiveTheSizeRoundedUp()
         Dim form = New frmMain().frmNorm
         form.txtSD.Text = "2"
         ' 4 * 2^2 * 1.959964^2 / 1^2 = 61.46
-        Assert.Equal("The required sample size is  61", form.lblAns.Text)
+        Assert.Equal("The required sample size is  62", form.lblAns.Text)
     End Sub
 
     <Theory>
