@@ -21,7 +21,7 @@ Partial Class frmPoisson
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.cmdBack = New System.Windows.Forms.Button()
 		Me.ssPoisson = New System.Windows.Forms.Label()
-		Me.margin = New System.Windows.Forms.TextBox()
+		Me.txtMargin = New System.Windows.Forms.TextBox()
 		Me.lblMargin = New System.Windows.Forms.Label()
 		Me.Label1 = New System.Windows.Forms.Label()
 		Me.fraCoef = New System.Windows.Forms.GroupBox()
@@ -53,14 +53,14 @@ Partial Class frmPoisson
 		Me.ssPoisson.Size = New System.Drawing.Size(272, 64)
 		Me.ssPoisson.TabIndex = 8
 		'
-		'margin
+		'txtMargin
 		'
-		Me.margin.Location = New System.Drawing.Point(80, 104)
-		Me.margin.Name = "margin"
-		Me.margin.Size = New System.Drawing.Size(32, 21)
-		Me.margin.TabIndex = 9
-		Me.margin.Text = "5"
-		Me.margin.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me.txtMargin.Location = New System.Drawing.Point(80, 104)
+		Me.txtMargin.Name = "txtMargin"
+		Me.txtMargin.Size = New System.Drawing.Size(32, 21)
+		Me.txtMargin.TabIndex = 9
+		Me.txtMargin.Text = "5"
+		Me.txtMargin.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
 		'
 		'lblMargin
 		'
@@ -160,7 +160,7 @@ Partial Class frmPoisson
 		Me.Controls.Add(Me.fraCoef)
 		Me.Controls.Add(Me.Label1)
 		Me.Controls.Add(Me.lblMargin)
-		Me.Controls.Add(Me.margin)
+		Me.Controls.Add(Me.txtMargin)
 		Me.Controls.Add(Me.ssPoisson)
 		Me.Controls.Add(Me.cmdBack)
 		Me.Font = New System.Drawing.Font("Symbol", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
@@ -172,7 +172,7 @@ Partial Class frmPoisson
 	End Sub
 	Public WithEvents cmdBack As System.Windows.Forms.Button
 	Friend WithEvents ssPoisson As System.Windows.Forms.Label
-	Friend WithEvents margin As System.Windows.Forms.TextBox
+	Friend WithEvents txtMargin As System.Windows.Forms.TextBox
 	Friend WithEvents lblMargin As System.Windows.Forms.Label
 	Friend WithEvents Label1 As System.Windows.Forms.Label
 	Public WithEvents fraCoef As System.Windows.Forms.GroupBox

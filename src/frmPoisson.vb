@@ -7,28 +7,28 @@ Public Class frmPoisson
 
     End Sub
 
-    Private Function ComputePoissonSampleSize()
+    Private Sub ComputePoissonSampleSize()
         Dim msize As Double, coefficient As Integer
-        Dim level As Double, intsize As Integer
+        Dim z As Double, intsize As Integer
         ' Repeats the range check because the option handlers and Load call this directly. An
         ' invalid margin leaves the previous result shown, with no message.
-        If IsNumeric(margin.Text) AndAlso (CDbl(margin.Text) > 0) AndAlso (CDbl(margin.Text) < 100) Then
-            msize = (CDbl(margin.Text) / 100)
-            If (CBool(opt99.Checked)) Then
-                ' Each level is the two-sided standard normal quantile for the chosen confidence.
-                level = 2.575829
+        If IsNumeric(txtMargin.Text) AndAlso (CDbl(txtMargin.Text) > 0) AndAlso (CDbl(txtMargin.Text) < 100) Then
+            msize = (CDbl(txtMargin.Text) / 100)
+            If opt99.Checked Then
+                ' z is the two-sided standard normal quantile for the chosen confidence.
+                z = 2.575829
                 coefficient = 99
             Else
-                If CBool(opt95.Checked) Then
-                    level = 1.959964
+                If opt95.Checked Then
+                    z = 1.959964
                     coefficient = 95
                 Else
-                    If CBool(opt90.Checked) Then
-                        level = 1.644854
+                    If opt90.Checked Then
+                        z = 1.644854
                         coefficient = 90
                     Else
-                        If CBool(Me.opt80.Checked) Then
-                            level = 1.281552
+                        If Me.opt80.Checked Then
+                            z = 1.281552
                             coefficient = 80
                         End If
                     End If
@@ -37,16 +37,16 @@ Public Class frmPoisson
             ' Sample size is the squared ratio of the normal quantile to the relative margin,
             ' rounded up. At 95% with margin 5: 1.959964 / 0.05 = 39.199, squared 1536.58, shown
             ' as 1537.
-            intsize = Math.Ceiling((level / msize) ^ 2)
-            ssPoisson.Text = ("The sample size which is necessary to estimate incidence rate to within " & margin.Text & "% of its value at the level " & coefficient & "% is " & intsize & ".")
+            intsize = Math.Ceiling((z / msize) ^ 2)
+            ssPoisson.Text = ("The sample size which is necessary to estimate incidence rate to within " & txtMargin.Text & "% of its value at the level " & coefficient & "% is " & intsize & ".")
         End If
-    End Function
+    End Sub
 
-    Private Sub margin_textchanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles margin.TextChanged
+    Private Sub txtMargin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMargin.TextChanged
         Dim paramvalue As Double
         ' Non-numeric or empty text is silently ignored while typing.
-        If IsNumeric(margin.Text) Then
-            paramvalue = CDbl(margin.Text)
+        If IsNumeric(txtMargin.Text) Then
+            paramvalue = CDbl(txtMargin.Text)
             If ((paramvalue > 0) And (paramvalue < 100)) Then
                 ComputePoissonSampleSize()
             Else

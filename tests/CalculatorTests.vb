@@ -83,11 +83,11 @@ Public Class PoissonTests
     <Fact>
     Public Sub MarginGivesTheSizeRoundedUpAndANonNumericMarginLeavesIt()
         Dim form = New frmMain().frmPoisson
-        form.margin.Text = "10"
+        form.txtMargin.Text = "10"
         ' (1.959964 / 0.10)^2 = 384.15
         Dim expected = "The sample size which is necessary to estimate incidence rate to within 10% of its value at the level 95% is 385."
         Assert.Equal(expected, form.ssPoisson.Text)
-        form.margin.Text = "x"
+        form.txtMargin.Text = "x"
         Assert.Equal(expected, form.ssPoisson.Text)
     End Sub
 End Class
