@@ -48,7 +48,7 @@ Friend Class frmTwoBin
     End Sub
 
     Private Sub calculate()
-        Dim p1, p2, n, n2, width, w, factor As Double
+        Dim p1, p2, n, ratio, n2, w, factor As Double
 
         ' These are two-sided normal quantiles. If no button is checked, factor stays 0 and n
         ' comes out 0.
@@ -66,7 +66,7 @@ Friend Class frmTwoBin
         p1 = CDbl(txtProb1.Text)
         p2 = CDbl(txtProb2.Text)
         w = CDbl(txtWidth.Text)
-        n2 = CDbl(nratio.Text)
+        ratio = CDbl(nratio.Text)
 
         If (p1 >= 1 Or p1 <= 0 Or p2 >= 1 Or p2 <= 0) Then
             lblAns.Text = "Error, ensure 0 < probabilities < 1"
@@ -78,31 +78,31 @@ Friend Class frmTwoBin
             Exit Sub
         End If
 
-        If n2 <= 0 Then
+        If ratio <= 0 Then
             lblAns.Text = "Error, n2/n1 ratio must be > 0"
             Exit Sub
         End If
 
-        ' Total width w means a half-width of w/2, hence the factor 4; n2 holds the n2/n1 ratio
-        ' here. With the defaults (p1 = p2 = 0.5, w = 0.10, ratio 1, 95%): 4 × 0.5 × 3.8415 / 0.01
+        ' Total width w means a half-width of w/2, hence the factor 4. With the
+        ' defaults (p1 = p2 = 0.5, w = 0.10, ratio 1, 95%): 4 × 0.5 × 3.8415 / 0.01
         ' ≈ 768.3, which is rounded up to 769.
-        n = 4 * ((p1 * (1 - p1)) + (p2 * (1 - p2) / n2)) * (factor ^ 2) / (w ^ 2)
+        n = 4 * ((p1 * (1 - p1)) + (p2 * (1 - p2) / ratio)) * (factor ^ 2) / (w ^ 2)
 
         If n > 2000000000 Then
             lblAns.Text = "Sample size > 2 billion...experiment seems infeasible!"
             Exit Sub
 
-        ElseIf n2 = 1 Then
+        ElseIf ratio = 1 Then
             n = Math.Ceiling(n)
             lblAns.Text = "The required sample size is  " + CStr(n) + "  Per Group"
             Exit Sub
         Else
             ' Group 2 is sized from the unrounded group 1 size, so each count is rounded up only
-            ' once. width now holds the group 2 count.
-            width = n2 * n
+            ' once.
+            n2 = ratio * n
             n = Math.Ceiling(n)
-            width = Math.Ceiling(width)
-            lblAns.Text = "The required sample sizes are " & n & " in Group 1 and " & width & " in Group 2"
+            n2 = Math.Ceiling(n2)
+            lblAns.Text = "The required sample sizes are " & n & " in Group 1 and " & n2 & " in Group 2"
         End If
 
         Exit Sub
@@ -158,9 +158,5 @@ Friend Class frmTwoBin
 
     Private Sub nratio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nratio.TextChanged
         calculate()
-    End Sub
-
-    Private Sub frmTwoBin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
     End Sub
 End Class
