@@ -43,8 +43,8 @@ Friend Class frmTwoNorm
         Me.Close()
     End Sub
     Private Sub calculate()
-        Dim Temp, n1, n2 As Double
-        Dim Temp3, Temp4, t, val_Renamed As Double
+        Dim n2, SD1, SD2 As Double
+        Dim width, ratio, t, n1 As Double
         ' Two-sided standard normal quantiles for each confidence level.
         If opt99.Checked = True Then
             t = 2.575829 '00-- for normal distribution set df=very large
@@ -64,39 +64,37 @@ Friend Class frmTwoNorm
         If Not IsNumeric(txtSD1.Text) Or Not IsNumeric(txtSD2.Text) Or Not IsNumeric(txtWidth.Text) Or Not IsNumeric(nratio.Text) Then
             lblAns.Text = "Error, non-numeric input"
         Else
-            ' n1 and n2 hold the two standard deviations, not sample sizes. Temp3 is the total
-            ' width and Temp4 is n2/n1.
-            n1 = CDbl(txtSD1.Text)
-            n2 = CDbl(txtSD2.Text)
-            Temp3 = CDbl(txtWidth.Text)
-            Temp4 = CDbl(nratio.Text)
+            SD1 = CDbl(txtSD1.Text)
+            SD2 = CDbl(txtSD2.Text)
+            width = CDbl(txtWidth.Text)
+            ratio = CDbl(nratio.Text)
             'do some more error checking
-            If n1 < 0 Or n2 < 0 Then
+            If SD1 < 0 Or SD2 < 0 Then
                 lblAns.Text = "Error, check that your SD's are >= 0"
-            ElseIf Temp3 <= 0 Then
+            ElseIf width <= 0 Then
                 lblAns.Text = "Error, widths must be > 0"
                 'aug 03
-            ElseIf Temp4 <= 0 Then
+            ElseIf ratio <= 0 Then
                 lblAns.Text = "Error, n2/n1 ratio must be > 0"
             Else
                 'do the calculation for CI width
-                val_Renamed = 4 * (n1 ^ 2 + n2 ^ 2 / Temp4) * t ^ 2 / Temp3 ^ 2
+                n1 = 4 * (SD1 ^ 2 + SD2 ^ 2 / ratio) * t ^ 2 / width ^ 2
                 ' Example: 95%, both SDs 1, width 1, ratio 1 gives 4*(1+1)*1.959964^2/1 = 30.73,
-                ' which rounds up to 31 per group. val_Renamed is the group 1 size from half-width
+                ' which rounds up to 31 per group. n1 is the group 1 size from half-width
                 ' W/2: n1 = (t/(W/2))^2 * (SD1^2 + SD2^2/ratio).
-                If val_Renamed > 2.0E+09 Then 'must use exponential notation for 2 billion
+                If n1 > 2.0E+09 Then 'must use exponential notation for 2 billion
                     lblAns.Text = "Sample size > 2 billion...experiment seems infeasible!"
                 Else
-                    If Temp4 = 1 Then
-                        val_Renamed = Math.Ceiling(val_Renamed)
-                        lblAns.Text = "The required sample size is  " & CStr(val_Renamed) & "  Per Group"
+                    If ratio = 1 Then
+                        n1 = Math.Ceiling(n1)
+                        lblAns.Text = "The required sample size is  " & CStr(n1) & "  Per Group"
                     Else
                         ' Group 2 scales the unrounded group 1 size and is rounded up on its own.
                         ' With ratio 2: 23.05 gives 24 in group 1 and 46.1 gives 47 in group 2.
-                        Temp = Temp4 * val_Renamed
-                        val_Renamed = Math.Ceiling(val_Renamed)
-                        Temp = Math.Ceiling(Temp)
-                        lblAns.Text = "The required sample sizes are " & CStr(val_Renamed) & " in Group 1 and " & CStr(Temp) & " in Group 2"
+                        n2 = ratio * n1
+                        n1 = Math.Ceiling(n1)
+                        n2 = Math.Ceiling(n2)
+                        lblAns.Text = "The required sample sizes are " & CStr(n1) & " in Group 1 and " & CStr(n2) & " in Group 2"
                     End If
                 End If
             End If
