@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
-Imports System.Math
 Friend Class frmBin
 	Inherits System.Windows.Forms.Form
 #Region "Upgrade Support "
@@ -79,7 +77,7 @@ Friend Class frmBin
                 If estimate > 2000000000.0# Then
                     GoTo SizeErr
                 Else
-                    Sample = CInt(Math.Ceiling(4 * prob * (1 - prob) * (conf ^ 2) / width ^ 2))
+                    Sample = CInt(Math.Ceiling(estimate))
                 End If
                 lblAns.Text = "The required sample size is " & CStr(Sample)
             End If
@@ -95,8 +93,7 @@ fin:
     End Sub
 
     Private Sub opt99_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles opt99.CheckedChanged
-        Dim Checked As Boolean = eventSender.Checked
-        If Checked Then
+        If eventSender.Checked Then
             ' CheckedChanged also fires when a button is cleared; only the newly checked one
             ' recalculates.
             lblAns.Text = " "
@@ -104,22 +101,19 @@ fin:
         End If
     End Sub
     Private Sub opt95_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles opt95.CheckedChanged
-        Dim Checked As Boolean = eventSender.Checked
-        If Checked Then
+        If eventSender.Checked Then
             lblAns.Text = " "
             calculate()
         End If
     End Sub
     Private Sub opt90_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles opt90.CheckedChanged
-        Dim Checked As Boolean = eventSender.Checked
-        If Checked Then
+        If eventSender.Checked Then
             lblAns.Text = " "
             calculate()
         End If
     End Sub
     Private Sub opt80_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles opt80.CheckedChanged
-        Dim Checked As Boolean = eventSender.Checked
-        If Checked Then
+        If eventSender.Checked Then
             lblAns.Text = " "
             calculate()
         End If

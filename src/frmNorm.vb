@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.VisualBasic.Compatibility
 
 Friend Class frmNorm
 	Inherits System.Windows.Forms.Form
@@ -91,7 +90,7 @@ Friend Class frmNorm
 			Exit Sub
 		End If
 		
-		n = CInt(Math.Ceiling((4 * SD ^ 2 * z ^ 2) / (w ^ 2)))
+		n = CInt(Math.Ceiling(n0))
 		lblAns.Text = "The required sample size is  " & CStr(n)
 		
 	End Sub
